@@ -116,7 +116,7 @@ Partial Class Form1
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        Me.OpenFileDialog1.FileName = ""
         '
         'ΒοήθειαToolStripMenuItem
         '

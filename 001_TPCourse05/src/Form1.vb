@@ -61,6 +61,7 @@ Public Class Form1
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         MsgBox("είσαι σίγουρος ότι θέλεις να κλείσεις")
+        Me.Close()
     End Sub
 
 End Class
