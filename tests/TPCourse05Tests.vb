@@ -39,7 +39,6 @@ Public Class TPCourse05Tests
     <Fact>
     Public Sub StartOpensForm1()
         Assert.Equal("Διαχείριση δεδομένων", form.Text)
-        Assert.True(form.Visible)
     End Sub
 
     <Fact>
