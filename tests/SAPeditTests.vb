@@ -18,7 +18,7 @@ Public Class SAPeditTests
     Private Shared ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
     Private ReadOnly model As String = Path.Combine(folder, "frame.$2k")
     Private ReadOnly original As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "frame.$2k"))
-    Private ReadOnly moved As String = original.Replace("XorR=3   Y=0   Z=0   SpecialJt", "XorR=5   Y=1.5   Z=-2   SpecialJt")
+    Private ReadOnly moved As String = original.Replace("Joint=2   CoordSys=GLOBAL   CoordType=Cartesian   XorR=3   Y=0   Z=0", "Joint=2   CoordSys=GLOBAL   CoordType=Cartesian   XorR=5   Y=1.5   Z=-2")
     Private form As frmMain = New Program().Start()
 
     Public Sub New()
@@ -55,7 +55,7 @@ Public Class SAPeditTests
         Open()
         Assert.Equal(model, form.lblfilepath.Text)
         Assert.Equal("Όνομα αρχείου SAP2000: " & Path.Combine(folder, "frame"), form.lblsapname.Text)
-        Assert.Equal("Αριθμός κόμβων προσομοιώματος = 3", form.lblJointCount.Text)
+        Assert.Equal("Αριθμός κόμβων προσομοιώματος = 4", form.lblJointCount.Text)
         Assert.Equal("Αριθμός χαρακτήρων αρχείου = " & original.Length, form.lblcharnum.Text)
         Assert.EndsWith(original, form.rtbcontents.Text)
         Assert.True(form.GroupBox2.Visible)
@@ -71,7 +71,7 @@ Public Class SAPeditTests
     End Sub
 
     <Fact>
-    Public Sub ChangeReplacesTheJointsCoordinates()
+    Public Sub ChangeReplacesTheJointsCoordinatesAndNotThoseOfAJointAtTheSamePlace()
         Open()
         Change("2", "5", "1.5", "-2", "")
         Assert.Equal(moved, form.rtbcontents.Text)
@@ -83,6 +83,7 @@ Public Class SAPeditTests
         Dim shown = form.rtbcontents.Text
         Change("abc", "")
         Change("4", "")
+        Change("9", "")
         Assert.Equal(shown, form.rtbcontents.Text)
     End Sub
 

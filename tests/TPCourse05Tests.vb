@@ -36,6 +36,12 @@ Public Class TPCourse05Tests
         Return IO.File.ReadAllLines(file)
     End Function
 
+    Private Sub Open(ByVal name As String)
+        Using Answer(Path.Combine(folder, name))
+            form.ΆνοιγμαToolStripMenuItem.PerformClick()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub StartOpensForm1()
         Assert.Equal("Διαχείριση δεδομένων", form.Text)
@@ -55,6 +61,19 @@ Public Class TPCourse05Tests
     End Sub
 
     <Fact>
+    Public Sub ComputeRejectsACountAbove100OrNotANumber()
+        Compute("2")
+        For Each count In {"101", "abc"}
+            Using Answer("")
+                Compute(count)
+            End Using
+        Next
+        Dim lines = Save("a.ent")
+        Assert.Equal("Αριθμός δομικών στοιχείων = 2", lines(0))
+        Assert.Equal(8, lines.Length)
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesCountDescriptionAndOneValueALine()
         Compute("2")
         Dim lines = Save("a.ent")
@@ -64,25 +83,27 @@ Public Class TPCourse05Tests
     End Sub
 
     <Fact>
-    Public Sub OpenReadsTheFirstLineAndTheValuesBack()
+    Public Sub OpenReadsTheCountAndTheValuesBack()
         Compute("2")
         Dim saved = Save("a.ent")
-        Compute("2")
-        Using Answer(Path.Combine(folder, "a.ent"))
-            form.ΆνοιγμαToolStripMenuItem.PerformClick()
-        End Using
-        Assert.Equal(saved(0), form.TextBox1.Text)
-        Assert.Equal(saved.Skip(2), Save("b.ent").Skip(2))
+        Compute("1")
+        Open("a.ent")
+        Assert.Equal("2", form.TextBox1.Text)
+        Assert.Equal(saved, Save("b.ent"))
     End Sub
 
     <Fact>
     Public Sub CancelledDialogsWriteAndOpenNothing()
-        form.TextBox1.Text = "2"
+        Compute("2")
+        Dim saved = Save("a.ent")
+        Open("a.ent")
+        Compute("3")
         Using Answer()
             form.ΑποθήκευσηToolStripMenuItem.PerformClick()
             form.ΆνοιγμαToolStripMenuItem.PerformClick()
         End Using
-        Assert.Equal("2", form.TextBox1.Text)
+        Assert.Equal("3", form.TextBox1.Text)
+        Assert.Equal(saved, IO.File.ReadAllLines(Path.Combine(folder, "a.ent")))
     End Sub
 
     <Fact>

@@ -10,6 +10,10 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim i As Integer
+        If Not IsNumeric(TextBox1.Text) OrElse CDbl(TextBox1.Text) > 100 Then
+            MsgBox("Μή έγκυρος αριθμός δομικών στοιχείων", MsgBoxStyle.Critical, "Σφάλμα")
+            Return
+        End If
         ArithmosDomikonStoixeion = TextBox1.Text
         For i = 1 To ArithmosDomikonStoixeion
             ' Rnd gives values in [0,1), so Mx falls in 60 to 75, Mz in 50 to 75 and N in -250 to
@@ -23,10 +27,9 @@ Public Class Form1
     Private Sub ΑποθήκευσηToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ΑποθήκευσηToolStripMenuItem.Click
         Dim i As Integer
         SaveFileDialog1.Filter = "Αρχεία εντατικών μεγεθών (*.ent)|*.ent"
-        SaveFileDialog1.ShowDialog()
-        If SaveFileDialog1.FileName <> "" Then
+        If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
-            PrintLine(1, TAB(1), "Αριθμός δομικών στοιχείων = " & TextBox1.Text)
+            PrintLine(1, TAB(1), "Αριθμός δομικών στοιχείων = " & ArithmosDomikonStoixeion)
             PrintLine(1, "εγγραφή Mx (kNm), Mz (kNm), N(kN) ανά τριάδες σε μια στήλη")
             ' One value per line, Mx, Mz, N for each member; Open reads them back in this order.
             For i = 1 To ArithmosDomikonStoixeion
@@ -43,19 +46,23 @@ Public Class Form1
         Dim Arxi As String
         OpenFileDialog1.Filter = "Αρχεία εντατικών μεγεθών (*.ent)|*.ent"
 
-        OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName <> "" Then
+        If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
-            TextBox1.Text = LineInput(1)
-            ' The column description line is read only to move past it.
-            Arxi = LineInput(1)
-            ' The count is the one Button1 last set; the first file line only fills TextBox1.
-            For i = 1 To ArithmosDomikonStoixeion
-                Mx(i) = LineInput(1)
-                Mz(i) = LineInput(1)
-                N(i) = LineInput(1)
-            Next i
-            FileClose(1)
+            Try
+                TextBox1.Text = LineInput(1)
+                ' The count is the one the first file line gives after "=".
+                TextBox1.Text = Trim(Mid(TextBox1.Text, InStr(TextBox1.Text, "=") + 1))
+                ArithmosDomikonStoixeion = TextBox1.Text
+                ' The column description line is read only to move past it.
+                Arxi = LineInput(1)
+                For i = 1 To ArithmosDomikonStoixeion
+                    Mx(i) = LineInput(1)
+                    Mz(i) = LineInput(1)
+                    N(i) = LineInput(1)
+                Next i
+            Finally
+                FileClose(1)
+            End Try
         End If
     End Sub
 

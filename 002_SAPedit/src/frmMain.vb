@@ -32,7 +32,7 @@ Public Class frmMain
         sapd = My.Computer.FileSystem.CurrentDirectory
         reader.Close()
         lblfilepath.Text = OpenFileDialog1.FileName.ToString
-        Me.rtbcontents.Text = "Διαδρομή: " & contents
+        Me.rtbcontents.Text = contents
         Me.keimeno = contents
         Me.sapn = Me.lblfilepath.Text
         Me.sapn = Replace(Me.sapn, ".$2k", "")
@@ -77,8 +77,8 @@ Public Class frmMain
         Dim NewValue As String
         joint = Int(Val(InputBox("Αριθμός κόμβου του οποίου θα αλλάξουν οι συντεταγμένες")))
         ' charcount comes from the last opened file. Val gives 0 for non-numeric input, so that
-        ' input is rejected here.
-        If joint < 1 Or joint > charcount Then
+        ' input is rejected here, as is a joint that has no "Joint=" record.
+        If joint < 1 Or joint > charcount Or InStr(keimeno, "Joint=" & joint) = 0 Then
             MsgBox("Μή έγκυρος αριθμός κόμβου", MsgBoxStyle.Critical, "Σφάλμα")
             Return
         End If
@@ -99,8 +99,9 @@ Public Class frmMain
         k1 = Mid(sInput, xpos1, xpos2 - xpos1)
         MsgBox("Νέες Συντεταγμένες Κόμβου " & joint & ":" & Chr(13) & "X=" & x & ", Y=" & y & ", Z=" & z, MsgBoxStyle.Exclamation)
         spacer = "   "
-        ' The new text ends with a spacer so that a gap is kept before "SpecialJt=".
-        keimeno = Replace(keimeno, k1, ("XorR=" & x & spacer & "Y=" & y & spacer & "Z=" & z & spacer))
+        ' Only this joint's k1, at xpos1, is replaced. The new text ends with a spacer so that a gap
+        ' is kept before "SpecialJt=".
+        keimeno = Mid(keimeno, 1, xpos1 - 1) & Replace(keimeno, k1, ("XorR=" & x & spacer & "Y=" & y & spacer & "Z=" & z & spacer), xpos1, 1)
 
         rtbcontents.Text = keimeno
     End Sub
