@@ -38,7 +38,7 @@ Public Class SAPeditTests
 
     Private Sub Change(ByVal ParamArray replies() As String)
         Using Answer(replies)
-            form.cmbChange.PerformClick()
+            form.cmdChange.PerformClick()
         End Using
     End Sub
 

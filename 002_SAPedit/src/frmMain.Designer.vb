@@ -36,7 +36,7 @@ Partial Class frmMain
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button1 = New System.Windows.Forms.Button
-        Me.cmbChange = New System.Windows.Forms.Button
+        Me.cmdChange = New System.Windows.Forms.Button
         Me.MenuStrip1.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
@@ -153,7 +153,7 @@ Partial Class frmMain
         '
         Me.GroupBox2.Controls.Add(Me.Button2)
         Me.GroupBox2.Controls.Add(Me.Button1)
-        Me.GroupBox2.Controls.Add(Me.cmbChange)
+        Me.GroupBox2.Controls.Add(Me.cmdChange)
         Me.GroupBox2.Controls.Add(Me.rtbcontents)
         Me.GroupBox2.Location = New System.Drawing.Point(12, 148)
         Me.GroupBox2.Name = "GroupBox2"
@@ -181,14 +181,14 @@ Partial Class frmMain
         Me.Button1.Text = "Αποθηκευση αρχείου %2k"
         Me.Button1.UseVisualStyleBackColor = True
         '
-        'cmbChange
+        'cmdChange
         '
-        Me.cmbChange.Location = New System.Drawing.Point(9, 325)
-        Me.cmbChange.Name = "cmbChange"
-        Me.cmbChange.Size = New System.Drawing.Size(102, 34)
-        Me.cmbChange.TabIndex = 3
-        Me.cmbChange.Text = "Αλλαγή συντεταγμένων"
-        Me.cmbChange.UseVisualStyleBackColor = True
+        Me.cmdChange.Location = New System.Drawing.Point(9, 325)
+        Me.cmdChange.Name = "cmdChange"
+        Me.cmdChange.Size = New System.Drawing.Size(102, 34)
+        Me.cmdChange.TabIndex = 3
+        Me.cmdChange.Text = "Αλλαγή συντεταγμένων"
+        Me.cmdChange.UseVisualStyleBackColor = True
         '
         'frmMain
         '
@@ -229,6 +229,6 @@ Partial Class frmMain
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents cmbChange As System.Windows.Forms.Button
+    Friend WithEvents cmdChange As System.Windows.Forms.Button
 
 End Class

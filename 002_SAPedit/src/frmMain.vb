@@ -68,7 +68,7 @@ Public Class frmMain
         Me.GroupBox2.Visible = True
     End Sub
 
-    Private Sub cmbChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbChange.Click
+    Private Sub cmdChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdChange.Click
         Dim j As Integer
         Dim k1 As String
         Dim spacer As String
