@@ -31,7 +31,7 @@ Public Class frmMain
         contents = reader.ReadToEnd
         sapd = My.Computer.FileSystem.CurrentDirectory
         reader.Close()
-        lblfilepath.Text = OpenFileDialog1.FileName.ToString
+        lblfilepath.Text = OpenFileDialog1.FileName
         Me.rtbcontents.Text = contents
         Me.keimeno = contents
         Me.sapn = Me.lblfilepath.Text
@@ -63,18 +63,16 @@ Public Class frmMain
         Loop
         charcount = lAns
         Me.lblJointCount.Text = "Αριθμός κόμβων προσομοιώματος = " & charcount
-        Me.lblcharnum.Text = "Αριθμός χαρακτήρων αρχείου = " & (CStr(Len(contents)))
+        Me.lblcharnum.Text = "Αριθμός χαρακτήρων αρχείου = " & Len(contents)
         ' The editing and saving buttons stay hidden until a file is loaded.
         Me.GroupBox2.Visible = True
     End Sub
 
     Private Sub cmdChange_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdChange.Click
-        Dim j As Integer
         Dim k1 As String
         Dim spacer As String
         Dim x, y, z, xpos1, xpos2 As Double
         Dim joint As Double
-        Dim NewValue As String
         joint = Int(Val(InputBox("Αριθμός κόμβου του οποίου θα αλλάξουν οι συντεταγμένες")))
         ' charcount comes from the last opened file. Val gives 0 for non-numeric input, so that
         ' input is rejected here, as is a joint that has no "Joint=" record.
@@ -89,7 +87,7 @@ Public Class frmMain
         schars = "Joint=" & joint
         ' Each search starts where the previous one matched, so "XorR=" and "SpecialJt=" are found
         ' after this joint's "Joint=" entry and not in an earlier record.
-        xpos1 = InStr(1, keimeno, ("Joint=" & joint), CompareMethod.Binary)
+        xpos1 = InStr(1, sInput, schars, CompareMethod.Binary)
         schars = "XorR="
         xpos1 = InStr(xpos1, sInput, schars, CompareMethod.Binary)
         schars = "SpecialJt="
