@@ -43,7 +43,6 @@ Public Class Form1
 
     Private Sub ΆνοιγμαToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ΆνοιγμαToolStripMenuItem.Click
         Dim i As Integer
-        Dim Arxi As String
         OpenFileDialog1.Filter = "Αρχεία εντατικών μεγεθών (*.ent)|*.ent"
 
         If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -54,7 +53,7 @@ Public Class Form1
                 TextBox1.Text = Trim(Mid(TextBox1.Text, InStr(TextBox1.Text, "=") + 1))
                 ArithmosDomikonStoixeion = TextBox1.Text
                 ' The column description line is read only to move past it.
-                Arxi = LineInput(1)
+                LineInput(1)
                 For i = 1 To ArithmosDomikonStoixeion
                     Mx(i) = LineInput(1)
                     Mz(i) = LineInput(1)
